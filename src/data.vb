@@ -1,0 +1,166 @@
+Partial Public Class data
+    Inherits System.Windows.Forms.Form
+
+    'フォームロード
+    Private Sub data_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The table is filled before the grid styles are set, so the grid opens with the stored
+        ' records already loaded.
+        Me.TbTableAdapter.FillBy1(Me.K225DataSet.tb)
+        ' Image columns draw a placeholder picture for null cells; a NullValue of Nothing draws
+        ' those cells blank instead.
+        Me.TbDataGridView.RowsDefaultCellStyle.NullValue() = Nothing
+        ' These styles act only on the form's own painting, not the grid's. AllPaintingInWmPaint
+        ' takes effect only when UserPaint is also set.
+        Me.SetStyle(ControlStyles.DoubleBuffer, True)
+        Me.SetStyle(ControlStyles.UserPaint, True)
+        Me.SetStyle(ControlStyles.AllPaintingInWmPaint, True)
+
+        Icon = My.Resources.k225
+
+        s_btn_releas(1)
+        ' Focus starts on the combo box, so the question number is chosen before any answers are
+        ' typed.
+        Cbx_d_qnum.Select()
+    End Sub
+
+    Private Sub Cbx_d_qnum_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cbx_d_qnum.SelectedIndexChanged
+        s_d_tbx_condition(1)
+    End Sub
+
+    Private Sub Tbxd1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tbx_d_r1.TextChanged
+        ' Once the box holds MaxLength characters, focus moves to the next box. SelectAll before
+        ' the move lets new typing replace an answer already there.
+        If Tbx_d_r1.TextLength = Tbx_d_r1.MaxLength Then
+            If Tbx_d_r2.Text <> "" Then
+                Tbx_d_r2.SelectAll()
+            End If
+            Tbx_d_r2.Focus()
+        End If
+        ' This runs on every change, after any focus move above.
+        s_d_tbx_condition(5)
+    End Sub
+
+    Private Sub Tbxd2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tbx_d_r2.TextChanged
+        If Tbx_d_r2.TextLength = Tbx_d_r2.MaxLength Then
+            If Tbx_d_r3.Text <> "" Then
+                Tbx_d_r3.SelectAll()
+            End If
+            Tbx_d_r3.Focus()
+        End If
+        s_d_tbx_condition(5)
+    End Sub
+
+    Private Sub Tbxd3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tbx_d_r3.TextChanged
+        If Tbx_d_r3.TextLength = Tbx_d_r3.MaxLength Then
+            If Tbx_d_r4.Text <> "" Then
+                Tbx_d_r4.SelectAll()
+            End If
+            Tbx_d_r4.Focus()
+        End If
+        s_d_tbx_condition(5)
+    End Sub
+
+    Private Sub Tbxd4(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tbx_d_r4.TextChanged
+        If Tbx_d_r4.TextLength = Tbx_d_r4.MaxLength Then
+            If Tbx_d_r5.Text <> "" Then
+                Tbx_d_r5.SelectAll()
+            End If
+            Tbx_d_r5.Focus()
+        End If
+        s_d_tbx_condition(5)
+    End Sub
+
+    Private Sub Tbxd5(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tbx_d_r5.TextChanged
+        If Tbx_d_r5.TextLength = Tbx_d_r5.MaxLength Then
+            ' The last box sends focus to the save button rather than back to the first box.
+            Btn_d_sv.Focus()
+        End If
+        s_d_tbx_condition(5)
+    End Sub
+
+'-----------------自動採点-------------------------
+
+    '初項
+
+    Public Sub s_yn_kfirst()
+        ' Column 1 is the key string, column 2 the first-term answer and column 3 its mark.
+        ' DBNull.ToString gives "", so a null cell counts as empty. An empty table skips the loop.
+        For i = 0 To K225DataSet.tb.Rows.Count - 1
+            ' The four tests exclude each other and cover every case, so column 3 is rewritten for
+            ' every row on each run.
+            If K225DataSet.tb.Rows(i).Item(1).ToString = "" And K225DataSet.tb.Rows(i).Item(2).ToString = "" Then
+                K225DataSet.tb.Rows(i).Item(3) = ""
+            End If
+            ' An answer with no key cannot be compared and is marked "?".
+            If K225DataSet.tb.Rows(i).Item(1).ToString = "" And K225DataSet.tb.Rows(i).Item(2).ToString <> "" Then
+                K225DataSet.tb.Rows(i).Item(3) = "?"
+            End If
+            ' A blank answer leaves the mark blank even when a key exists.
+            If K225DataSet.tb.Rows(i).Item(1).ToString <> "" And K225DataSet.tb.Rows(i).Item(2).ToString = "" Then
+                K225DataSet.tb.Rows(i).Item(3) = ""
+            End If
+            If K225DataSet.tb.Rows(i).Item(1).ToString <> "" And K225DataSet.tb.Rows(i).Item(2).ToString <> "" Then
+                ' Mid is 1-based and takes characters 1–2 of the key. A one-character key yields
+                ' just that character, and Mid never raises.
+                If K225DataSet.tb.Rows(i).Item(2).ToString = Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 1, 2) Then
+                    K225DataSet.tb.Rows(i).Item(3) = "×"
+                ElseIf K225DataSet.tb.Rows(i).Item(2).ToString <> Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 1, 2) Then
+                    K225DataSet.tb.Rows(i).Item(3) = "√"
+                End If
+            End If
+        Next i
+    End Sub
+
+    '公差（中間項）
+
+    Public Sub s_yn_kmiddle()
+        ' These are the same rules as s_yn_kfirst, applied to answer column 4 and mark column 5.
+        For i = 0 To K225DataSet.tb.Rows.Count - 1
+            If K225DataSet.tb.Rows(i).Item(1).ToString = "" And K225DataSet.tb.Rows(i).Item(4).ToString = "" Then
+                K225DataSet.tb.Rows(i).Item(5) = ""
+            End If
+            If K225DataSet.tb.Rows(i).Item(1).ToString = "" And K225DataSet.tb.Rows(i).Item(4).ToString <> "" Then
+                K225DataSet.tb.Rows(i).Item(5) = "?"
+            End If
+            If K225DataSet.tb.Rows(i).Item(1).ToString <> "" And K225DataSet.tb.Rows(i).Item(4).ToString = "" Then
+                K225DataSet.tb.Rows(i).Item(5) = ""
+            End If
+            If K225DataSet.tb.Rows(i).Item(1).ToString <> "" And K225DataSet.tb.Rows(i).Item(4).ToString <> "" Then
+                ' This compares characters 7–8 of the key. A key shorter than 7 gives "", which
+                ' never equals a non-empty answer, so such rows always take the second branch.
+                If K225DataSet.tb.Rows(i).Item(4).ToString = Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 7, 2) Then
+                    K225DataSet.tb.Rows(i).Item(5) = "×"
+                ElseIf K225DataSet.tb.Rows(i).Item(4).ToString <> Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 7, 2) Then
+                    K225DataSet.tb.Rows(i).Item(5) = "√"
+                End If
+            End If
+        Next i
+    End Sub
+
+    '公差（末項）
+
+    Public Sub s_yn_kend()
+        ' These are the same rules again, applied to answer column 6 and mark column 7.
+        For i = 0 To K225DataSet.tb.Rows.Count - 1
+            If K225DataSet.tb.Rows(i).Item(1).ToString = "" And K225DataSet.tb.Rows(i).Item(6).ToString = "" Then
+                K225DataSet.tb.Rows(i).Item(7) = ""
+            End If
+            If K225DataSet.tb.Rows(i).Item(1).ToString = "" And K225DataSet.tb.Rows(i).Item(6).ToString <> "" Then
+                K225DataSet.tb.Rows(i).Item(7) = "?"
+            End If
+            If K225DataSet.tb.Rows(i).Item(1).ToString <> "" And K225DataSet.tb.Rows(i).Item(6).ToString = "" Then
+                K225DataSet.tb.Rows(i).Item(7) = ""
+            End If
+            If K225DataSet.tb.Rows(i).Item(1).ToString <> "" And K225DataSet.tb.Rows(i).Item(6).ToString <> "" Then
+                ' This compares characters 13–14 of the key. For example, the key
+                ' "0123456789ABCDEF" gives "CD".
+                If K225DataSet.tb.Rows(i).Item(6).ToString = Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 13, 2) Then
+                    K225DataSet.tb.Rows(i).Item(7) = "×"
+                Else
+                    K225DataSet.tb.Rows(i).Item(7) = "√"
+                End If
+            End If
+        Next i
+    End Sub
+
+End Class
