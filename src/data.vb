@@ -163,4 +163,114 @@ Partial Public Class data
         Next i
     End Sub
 
+    '和尾・首尾合・二四差・杀号・出尾・組合
+
+    ' s_yn_kfirst's cases for answer column c and mark column m: True when the row holds both a draw
+    ' and an answer, which the caller then compares; otherwise the mark is "?" for an answer without
+    ' a draw and "" else.
+    Private Function f_yn_both(ByVal i As Integer, ByVal c As Integer, ByVal m As Integer) As Boolean
+        If K225DataSet.tb.Rows(i).Item(1).ToString <> "" And K225DataSet.tb.Rows(i).Item(c).ToString <> "" Then
+            Return True
+        ElseIf K225DataSet.tb.Rows(i).Item(1).ToString = "" And K225DataSet.tb.Rows(i).Item(c).ToString <> "" Then
+            K225DataSet.tb.Rows(i).Item(m) = "?"
+        Else
+            K225DataSet.tb.Rows(i).Item(m) = ""
+        End If
+        Return False
+    End Function
+
+    ' The five drawn numbers of row i; number k starts at character 3k-2 of column 1.
+    Private Function f_award(ByVal i As Integer) As Integer()
+        Dim n(4) As Integer
+        For k = 0 To 4
+            n(k) = Val(Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 3 * k + 1, 2))
+        Next
+        Return n
+    End Function
+
+    ' How many of the values listed in column c ("03 11 19") the draw holds, each listed value counted
+    ' once; with digits, how many of the listed digits ("3 7 9") end some drawn number.
+    Private Function f_yn_count(ByVal i As Integer, ByVal c As Integer, ByVal digits As Boolean) As Integer
+        Dim n() As Integer = f_award(i)
+        Dim count As Integer = 0
+        For Each v As String In Split(K225DataSet.tb.Rows(i).Item(c).ToString, " ")
+            For k = 0 To 4
+                If (digits And n(k) Mod 10 = Val(v)) Or (Not digits And n(k) = Val(v)) Then
+                    count += 1
+                    Exit For
+                End If
+            Next k
+        Next
+        Return count
+    End Function
+
+    ' Marks column m "×" where the answer in column c equals the value that f gives for the draw.
+    Private Sub s_yn_value(ByVal c As Integer, ByVal m As Integer, ByVal f As Func(Of Integer(), Integer))
+        For i = 0 To K225DataSet.tb.Rows.Count - 1
+            If f_yn_both(i, c, m) Then
+                If Val(K225DataSet.tb.Rows(i).Item(c).ToString) = f(f_award(i)) Then
+                    K225DataSet.tb.Rows(i).Item(m) = "×"
+                Else
+                    K225DataSet.tb.Rows(i).Item(m) = "√"
+                End If
+            End If
+        Next i
+    End Sub
+
+    Public Sub s_yn_khewei()
+        ' The last digit of the sum of the five numbers.
+        s_yn_value(8, 9, Function(n) (n(0) + n(1) + n(2) + n(3) + n(4)) Mod 10)
+    End Sub
+
+    Public Sub s_yn_ksouweihe()
+        ' The last digit of the first number plus the fifth.
+        s_yn_value(10, 11, Function(n) (n(0) + n(4)) Mod 10)
+    End Sub
+
+    Public Sub s_yn_k24cha()
+        ' The fourth number less the second.
+        s_yn_value(12, 13, Function(n) n(3) - n(1))
+    End Sub
+
+    Public Sub s_yn_knum()
+        ' Column 15 holds how many of the three kill numbers came; 0 or 1 is right.
+        For i = 0 To K225DataSet.tb.Rows.Count - 1
+            If f_yn_both(i, 14, 16) Then
+                K225DataSet.tb.Rows(i).Item(15) = f_yn_count(i, 14, False)
+                K225DataSet.tb.Rows(i).Item(16) = IIf(f_yn_count(i, 14, False) < 2, "√", "×")
+            End If
+        Next i
+    End Sub
+
+    Public Sub s_yn_cwei()
+        ' Column 18 holds how many of the three digits end a drawn number; 1 or more is right.
+        For i = 0 To K225DataSet.tb.Rows.Count - 1
+            If f_yn_both(i, 17, 19) Then
+                K225DataSet.tb.Rows(i).Item(18) = f_yn_count(i, 17, True)
+                K225DataSet.tb.Rows(i).Item(19) = IIf(f_yn_count(i, 17, True) > 0, "√", "×")
+            End If
+        Next i
+    End Sub
+
+    ' A pair in column c is wrong when both its numbers came.
+    Private Sub s_yn_kzuhe(ByVal c As Integer, ByVal m As Integer)
+        For i = 0 To K225DataSet.tb.Rows.Count - 1
+            If f_yn_both(i, c, m) Then
+                K225DataSet.tb.Rows(i).Item(m) = IIf(f_yn_count(i, c, False) = 2, "×", "√")
+            End If
+        Next i
+    End Sub
+
+    Public Sub s_yn_kzuhe1()
+        s_yn_kzuhe(20, 21)
+    End Sub
+
+    Public Sub s_yn_kzuhe2()
+        s_yn_kzuhe(22, 23)
+    End Sub
+
+    Public Sub s_yn_kzuhe3()
+        s_yn_kzuhe(24, 25)
+    End Sub
+
 End Class
