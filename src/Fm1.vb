@@ -247,7 +247,12 @@ Partial Public Class Fm1
     End Sub
 
     Private Sub Tool_web_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tool_web.Click
-        Process.Start("http://www.updates.example/")
+        If Environment.OSVersion.Platform = PlatformID.Win32NT Then
+            Process.Start("http://www.updates.example/")
+        Else
+            ' Mono's shell-execute of a URL stops after finding xdg-open, so it is called directly.
+            Process.Start("xdg-open", "http://www.updates.example/")
+        End If
     End Sub
 
     Private Sub Tool_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tool_help.Click

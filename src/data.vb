@@ -71,11 +71,12 @@ Partial Public Class data
     End Sub
 
     Private Sub Tbxd5(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tbx_d_r5.TextChanged
+        ' Runs before the focus move here: the save button takes focus only once it is enabled.
+        s_d_tbx_condition(5)
         If Tbx_d_r5.TextLength = Tbx_d_r5.MaxLength Then
             ' The last box sends focus to the save button rather than back to the first box.
             Btn_d_sv.Focus()
         End If
-        s_d_tbx_condition(5)
     End Sub
 
 '-----------------自動採点-------------------------

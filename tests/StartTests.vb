@@ -1,0 +1,17 @@
+Public Class StartTests
+
+    <Fact>
+    Public Sub SplashTimerHidesTheSplashAndShowsTheMainWindow()
+        NewDb()
+        Dim splash As s_k_ttf = DORTARIA.My.MyProject.Forms.s_k_ttf
+        splash.Show()
+        Assert.True(splash.Timer1.Enabled)
+        Pump(5000, Function() Not splash.Visible)
+        Assert.False(splash.Visible)
+        Assert.False(splash.Timer1.Enabled)
+        Dim main As Fm1 = DORTARIA.My.MyProject.Forms.Fm1
+        Assert.True(main.Visible)
+        main.Close()
+        Assert.True(splash.IsDisposed)
+    End Sub
+End Class
