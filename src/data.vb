@@ -237,8 +237,9 @@ Partial Public Class data
         ' Column 15 holds how many of the three kill numbers came; 0 or 1 is right.
         For i = 0 To K225DataSet.tb.Rows.Count - 1
             If f_yn_both(i, 14, 16) Then
-                K225DataSet.tb.Rows(i).Item(15) = f_yn_count(i, 14, False)
-                K225DataSet.tb.Rows(i).Item(16) = IIf(f_yn_count(i, 14, False) < 2, "√", "×")
+                Dim count As Integer = f_yn_count(i, 14, False)
+                K225DataSet.tb.Rows(i).Item(15) = count
+                K225DataSet.tb.Rows(i).Item(16) = IIf(count < 2, "√", "×")
             End If
         Next i
     End Sub
@@ -247,8 +248,9 @@ Partial Public Class data
         ' Column 18 holds how many of the three digits end a drawn number; 1 or more is right.
         For i = 0 To K225DataSet.tb.Rows.Count - 1
             If f_yn_both(i, 17, 19) Then
-                K225DataSet.tb.Rows(i).Item(18) = f_yn_count(i, 17, True)
-                K225DataSet.tb.Rows(i).Item(19) = IIf(f_yn_count(i, 17, True) > 0, "√", "×")
+                Dim count As Integer = f_yn_count(i, 17, True)
+                K225DataSet.tb.Rows(i).Item(18) = count
+                K225DataSet.tb.Rows(i).Item(19) = IIf(count > 0, "√", "×")
             End If
         Next i
     End Sub

@@ -54,48 +54,46 @@ Friend Module Ui
         Loop
     End Sub
 
+    ''' <summary>Runs act while a timer calls tick, as a user would answer what act opens.</summary>
+    Private Sub Ticking(ByVal tick As Action(Of Timer), ByVal act As Action)
+        Dim timer As New Timer() With {.Interval = 50}
+        AddHandler timer.Tick, Sub() tick(timer)
+        timer.Start()
+        Try
+            act()
+        Finally
+            timer.Dispose()
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Runs act while each message box it opens is answered, OK or else Cancel, and returns the
     ''' messages in the order they came.
     ''' </summary>
     Public Function Answering(ByVal act As Action, Optional ByVal ok As Boolean = True) As List(Of String)
         Dim seen As New List(Of String)
-        Dim timer As New Timer() With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
-                                           seen.Add(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
-                                           f.DialogResult = If(ok, DialogResult.OK, DialogResult.Cancel)
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            act()
-        Finally
-            timer.Dispose()
-        End Try
+        Ticking(Sub(timer)
+                    For Each f As Form In Application.OpenForms
+                        If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                            seen.Add(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
+                            f.DialogResult = If(ok, DialogResult.OK, DialogResult.Cancel)
+                            Exit For
+                        End If
+                    Next
+                End Sub, act)
         Return seen
     End Function
 
     ''' <summary>Runs act while the file dialog it opens is given fileName and accepted.</summary>
     Public Sub Choosing(ByVal dialog As FileDialog, ByVal fileName As String, ByVal act As Action)
         Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dialog)
-        Dim timer As New Timer() With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   Dim box As ComboBox = field("fileNameComboBox")
-                                   If box.Visible Then
-                                       timer.Stop()
-                                       box.Text = fileName
-                                       CType(field("openSaveButton"), Button).PerformClick()
-                                   End If
-                               End Sub
-        timer.Start()
-        Try
-            act()
-        Finally
-            timer.Dispose()
-        End Try
+        Ticking(Sub(timer)
+                    Dim box As ComboBox = field("fileNameComboBox")
+                    If box.Visible Then
+                        timer.Stop()
+                        box.Text = fileName
+                        CType(field("openSaveButton"), Button).PerformClick()
+                    End If
+                End Sub, act)
     End Sub
 End Module
