@@ -2091,7 +2091,7 @@ Partial Class Fm1
         '
         Me.SaveF1.DefaultExt = "txt"
         Me.SaveF1.Filter = "txt files (*.txt)|*.txt|All files (*.*)|*.*"
-        Me.SaveF1.InitialDirectory = "My.Computer.FileSystem.SpecialDirectories.MyDocuments"
+        Me.SaveF1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         Me.SaveF1.Title = "保存投注大底..."
         '
         'Lb_msg
@@ -2619,7 +2619,7 @@ Partial Class Fm1
         Me.Openf1.DefaultExt = "txt"
         Me.Openf1.FileName = "22选5投注结果..."
         Me.Openf1.Filter = "文本文件 (*.txt)|*.txt|所有文件 (*.*)|*.*"
-        Me.Openf1.InitialDirectory = "My.Computer.FileSystem.SpecialDirectories.MyDocuments"
+        Me.Openf1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         Me.Openf1.Title = "打开22选5投注结果"
         '
         'Fm1

@@ -262,7 +262,7 @@ Partial Public Class data
                         Dim rssutt As MsgBoxResult = MsgBox("提醒:" & vbNewLine & vbNewLine & _
                                                             "数据表的相同期号中已有开奖结果数据," & vbNewLine & _
                                                             "如果保存,则新结果会覆盖旧的!" & vbNewLine & vbNewLine & _
-                                                            "保存请按‘确定’,否则请按‘取消’!", vbCritical + vbOKCancel + vbQuestion, "谨慎操作...")
+                                                            "保存请按‘确定’,否则请按‘取消’!", vbCritical + vbOKCancel, "谨慎操作...")
                         If rssutt = MsgBoxResult.Ok Then
                             With K225DataSet.tb.FindBysnID(ISSUE)
                                 ' "#00" pads to two digits, e.g. 3, 7, 12, 18, 22 becomes "03 07

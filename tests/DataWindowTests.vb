@@ -80,6 +80,39 @@ Public Class DataWindowTests
         End Using
     End Sub
 
+    ''' <summary>The program's resources, with each image a new 1×1 image tagged with its name.</summary>
+    Private Class NamedImages
+        Inherits Global.System.Resources.ResourceManager
+        Public Sub New()
+            MyBase.New("DORTARIA.Resources", GetType(data).Assembly)
+        End Sub
+        Public Overrides Function GetObject(ByVal name As String, ByVal culture As Globalization.CultureInfo) As Object
+            Dim o As Object = MyBase.GetObject(name, culture)
+            Return If(TypeOf o Is Drawing.Bitmap, New Drawing.Bitmap(1, 1) With {.Tag = name}, o)
+        End Function
+    End Class
+
+    <Fact>
+    Public Sub TheMissViewShowsTheImageOfEachMissCount()
+        NewDb()
+        Dim images As Reflection.FieldInfo = GetType(Global.DORTARIA.My.Resources.Resources).GetField("resourceMan", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic)
+        images.SetValue(Nothing, New NamedImages())
+        Try
+            Using d As New data()
+                d.Show()
+                For Each r As DataRow In d.K225DataSet.tb.Rows
+                    r(1) = "01 02 03 04 05"
+                Next
+                d.btn_d_award.PerformClick()
+                ' Number 8 has missed 13 periods before the first row, so row h shows 14 + h.
+                Assert.Equal("k34", CType(d.TbDataGridView.Rows(20).Cells(8 + 48).Value, Drawing.Image).Tag)
+                Assert.Equal("k60", CType(d.TbDataGridView.Rows(46).Cells(8 + 48).Value, Drawing.Image).Tag)
+            End Using
+        Finally
+            images.SetValue(Nothing, Nothing)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub EnteringARealDrawStoresItAndEveryMark()
         NewDb()
