@@ -1,4 +1,0 @@
-Partial Class data
-    Inherits System.Windows.Forms.Form
-
-End Class
