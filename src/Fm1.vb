@@ -271,7 +271,7 @@ Partial Public Class Fm1
 
     Private Sub Fm1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         ' The splash is the main form and only hidden: closing it ends the program.
-        s_k_ttf.Close()
+        Splash.Close()
     End Sub
 
 End Class

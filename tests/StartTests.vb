@@ -3,7 +3,7 @@ Public Class StartTests
     <Fact>
     Public Sub SplashTimerHidesTheSplashAndShowsTheMainWindow()
         NewDb()
-        Dim splash As s_k_ttf = DORTARIA.My.MyProject.Forms.s_k_ttf
+        Dim splash As Splash = DORTARIA.My.MyProject.Forms.Splash
         splash.Show()
         Assert.True(splash.Timer1.Enabled)
         Pump(5000, Function() Not splash.Visible)

@@ -17,7 +17,7 @@ Namespace My
         ' The splash is the main form; its timer hides it and shows Fm1.
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.DORTARIA.s_k_ttf
+            Me.MainForm = Global.DORTARIA.Splash
         End Sub
     End Class
 
