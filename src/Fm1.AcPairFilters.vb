@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports System.Math
 Imports VB = Microsoft.VisualBasic
 Partial Public Class Fm1
     Inherits System.Windows.Forms.Form

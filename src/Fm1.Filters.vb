@@ -1,14 +1,4 @@
 Imports VB = Microsoft.VisualBasic
-Imports System
-Imports System.Security.Cryptography
-Imports System.Data
-Imports System.Data.OleDb
-Imports System.Data.SqlTypes
-Imports System.Drawing.Color
-Imports System.Drawing.Image
-Imports System.Drawing.Printing
-Imports System.Drawing.Drawing2D
-Imports System.Drawing.Imaging
 Partial Public Class Fm1
     Inherits System.Windows.Forms.Form
 
@@ -216,7 +206,6 @@ Partial Public Class Fm1
 
         Dim mytext As String = ""
         Dim count As Integer = 0
-        Dim mycollection As Collection = New Collection 'collection 对象...
         ' A row is kept only when no filter marked it. Columns 1 to 5 hold the five numbers, each
         ' printed two digits wide, so 3 becomes "03".
         For i As Integer = 0 To Me.Dview.RowCount - 1

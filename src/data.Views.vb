@@ -152,7 +152,7 @@ Partial Public Class data
     ''' <remarks></remarks>
     Public Sub s_zoushi(ByVal s As Integer)
         '显示的个数要大于开号的个数
-        Dim ga(15), mi(22) As Image
+        Dim ga(15) As Image
         ga(0) = My.Resources.Resources.dis0
         ga(1) = My.Resources.Resources.dis1
         ga(2) = My.Resources.Resources.dis2
@@ -170,29 +170,6 @@ Partial Public Class data
         ga(14) = My.Resources.Resources.rou
         ga(15) = My.Resources.Resources.ji
 
-
-        mi(1) = My.Resources.Resources.disred01
-        mi(2) = My.Resources.Resources.disred02
-        mi(3) = My.Resources.Resources.disred03
-        mi(4) = My.Resources.Resources.disred04
-        mi(5) = My.Resources.Resources.disred05
-        mi(6) = My.Resources.Resources.disred06
-        mi(7) = My.Resources.Resources.disred07
-        mi(8) = My.Resources.Resources.disred08
-        mi(9) = My.Resources.Resources.disred09
-        mi(10) = My.Resources.Resources.disred10
-        mi(11) = My.Resources.Resources.disred11
-        mi(12) = My.Resources.Resources.disred12
-        mi(13) = My.Resources.Resources.disred13
-        mi(14) = My.Resources.Resources.disred14
-        mi(15) = My.Resources.Resources.disred15
-        mi(16) = My.Resources.Resources.disred16
-        mi(17) = My.Resources.Resources.disred17
-        mi(18) = My.Resources.Resources.disred18
-        mi(19) = My.Resources.Resources.disred19
-        mi(20) = My.Resources.Resources.disred20
-        mi(21) = My.Resources.Resources.disred21
-        mi(22) = My.Resources.Resources.disred22
         For h = 0 To K225DataSet.tb.Rows.Count - 1 '行数
             Dim ka, ki, ge, k, x, y, p, o, n, m, wei, wei2, zh, ween, swh As Integer
 
@@ -242,45 +219,35 @@ Partial Public Class data
                     ' stale marks. Columns 39 to 48 hold digits 0 to 9, 30-31 parity, 32-33 zh,
                     ' 34-35 k and 36-38 wei.
                     For i = 39 To 48
-                        Dim K1 As Integer
-                        K1 = i - 39
-                        If K1 = ween Then
+                        If i - 39 = ween Then
                             TbDataGridView.Rows(h).Cells(i).Value = ga(ween)
                         Else
                             TbDataGridView.Rows(h).Cells(i).Value = Nothing
                         End If
                     Next
                     For i = 30 To 31
-                        Dim K1 As Integer
-                        K1 = i - 30
-                        If K1 = m Then
+                        If i - 30 = m Then
                             TbDataGridView.Rows(h).Cells(i).Value = ga(m + 14)
                         Else
                             TbDataGridView.Rows(h).Cells(i).Value = Nothing
                         End If
                     Next
                     For i = 32 To 33
-                        Dim K1 As Integer
-                        K1 = i - 32
-                        If K1 = zh Then
+                        If i - 32 = zh Then
                             TbDataGridView.Rows(h).Cells(i).Value = ga(zh + 12)
                         Else
                             TbDataGridView.Rows(h).Cells(i).Value = Nothing
                         End If
                     Next
                     For i = 34 To 35
-                        Dim K1 As Integer
-                        K1 = i - 34
-                        If K1 = k Then
+                        If i - 34 = k Then
                             TbDataGridView.Rows(h).Cells(i).Value = ga(k + 10)
                         Else
                             TbDataGridView.Rows(h).Cells(i).Value = Nothing
                         End If
                     Next
                     For i = 36 To 38
-                        Dim K1 As Integer
-                        K1 = i - 36
-                        If K1 = wei Then
+                        If i - 36 = wei Then
                             TbDataGridView.Rows(h).Cells(i).Value = ga(wei)
                         Else
                             TbDataGridView.Rows(h).Cells(i).Value = Nothing
@@ -292,45 +259,35 @@ Partial Public Class data
                     ' Same layout for swh: 71 to 80 the digit, 81-82 parity, 83-84 p, 85-86 n,
                     ' 87-89 wei2.
                     For i = 71 To 80
-                        Dim K1 As Integer
-                        K1 = i - 71
-                        If K1 = swh Then
+                        If i - 71 = swh Then
                             TbDataGridView.Rows(h).Cells(i).Value = ga(swh)
                         Else
                             TbDataGridView.Rows(h).Cells(i).Value = Nothing
                         End If
                     Next
                     For i = 81 To 82
-                        Dim K1 As Integer
-                        K1 = i - 81
-                        If K1 = o Then
+                        If i - 81 = o Then
                             TbDataGridView.Rows(h).Cells(i).Value = ga(o + 14)
                         Else
                             TbDataGridView.Rows(h).Cells(i).Value = Nothing
                         End If
                     Next
                     For i = 83 To 84
-                        Dim K1 As Integer
-                        K1 = i - 83
-                        If K1 = p Then
+                        If i - 83 = p Then
                             TbDataGridView.Rows(h).Cells(i).Value = ga(p + 12)
                         Else
                             TbDataGridView.Rows(h).Cells(i).Value = Nothing
                         End If
                     Next
                     For i = 85 To 86
-                        Dim K1 As Integer
-                        K1 = i - 85
-                        If K1 = n Then
+                        If i - 85 = n Then
                             TbDataGridView.Rows(h).Cells(i).Value = ga(n + 10)
                         Else
                             TbDataGridView.Rows(h).Cells(i).Value = Nothing
                         End If
                     Next
                     For i = 87 To 89
-                        Dim K1 As Integer
-                        K1 = i - 87
-                        If K1 = wei2 Then
+                        If i - 87 = wei2 Then
                             TbDataGridView.Rows(h).Cells(i).Value = ga(wei2)
                         Else
                             TbDataGridView.Rows(h).Cells(i).Value = Nothing
