@@ -153,7 +153,7 @@ Partial Public Class Fm1
             Or Equals(s, chack(8)) Or Equals(s, chack(9)) Or Equals(s, chack(10)) Or Equals(s, chack(11)))) Then
             MsgBox("提醒:" & vbCrLf & _
                 "   最多仅允许怀疑二项," & vbCrLf & "   如果选择过多就没有意义了!", MsgBoxStyle.Exclamation, "谨慎操作...")
-            s.Checked = 0
+            s.Checked = False
         End If
     End Sub
     ''' <summary>
@@ -177,7 +177,7 @@ Partial Public Class Fm1
 
         Dim j As Integer = 0
         For j = 0 To 11
-            chack(j).Checked = 0
+            chack(j).Checked = False
         Next
     End Sub
     ''' <summary>
@@ -298,9 +298,9 @@ Partial Public Class Fm1
             Equals(s, checks(11)) Or Equals(s, checks(12)) Or Equals(s, checks(13)) Or _
             Equals(s, checks(14)) Or Equals(s, checks(15)) Or Equals(s, checks(16)) Or _
             Equals(s, checks(17)) Or Equals(s, checks(18)) Or Equals(s, checks(19)) Or _
-            Equals(s, checks(20)) Or Equals(s, checks(21))) And j > 4) Then
+            Equals(s, checks(20)) Or Equals(s, checks(21)))) Then
             MsgBox("提醒:" & vbCrLf & vbCrLf & "最多允许选定4个胆码!", MsgBoxStyle.Exclamation, "谨慎操作...")
-            s.Checked = 0
+            s.Checked = False
         End If
     End Sub
     ''' <summary>
@@ -368,7 +368,7 @@ Partial Public Class Fm1
 
             If (j + k = 0) Then
                 Btn_cbxcln.Enabled = False
-            ElseIf (j + k > 0) Then
+            Else
                 Btn_cbxcln.Enabled = True
             End If
         ElseIf (s = 0) Then
@@ -457,7 +457,7 @@ Partial Public Class Fm1
         Next i
         If (j = 0) Then
             Return
-        ElseIf (j > 0) Then
+        Else
             Dim flag As Integer = 0
             Dim irow As Integer = 0
             For irow = 0 To Dview.RowCount - 1

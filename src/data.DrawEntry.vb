@@ -271,7 +271,7 @@ Partial Public Class data
                                 s_d_tbx_condition(0)
                             End With
                         End If
-                    ElseIf K225DataSet.tb.FindBysnID(ISSUE).Item(1).ToString = "" Then
+                    Else
                         With K225DataSet.tb.FindBysnID(ISSUE)
                             .Item(1) = Val(Tbx_d_r1.Text).ToString("#00") & " " & Val(Tbx_d_r2.Text).ToString("#00") & " " & Val(Tbx_d_r3.Text).ToString("#00") & " " & Val(Tbx_d_r4.Text).ToString("#00") & " " & Val(Tbx_d_r5.Text).ToString("#00")
                         End With

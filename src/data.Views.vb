@@ -112,9 +112,8 @@ Partial Public Class data
             If count1 = 0 Then
                 If K225DataSet.tb.Rows(i).Item(1).ToString = "" Then
                     K225DataSet.tb.Rows(i).Item(29) = "?"
-                Else : If K225DataSet.tb.Rows(i).Item(1).ToString <> "" Then
-                        K225DataSet.tb.Rows(i).Item(29) = count2.ToString
-                    End If
+                Else
+                    K225DataSet.tb.Rows(i).Item(29) = count2.ToString
                 End If
             End If
         Next

@@ -8,7 +8,7 @@ Partial Public Class data
         Me.TbTableAdapter.FillBy1(Me.K225DataSet.tb)
         ' Image columns draw a placeholder picture for null cells; a NullValue of Nothing draws
         ' those cells blank instead.
-        Me.TbDataGridView.RowsDefaultCellStyle.NullValue() = Nothing
+        Me.TbDataGridView.RowsDefaultCellStyle.NullValue = Nothing
         ' These styles act only on the form's own painting, not the grid's. AllPaintingInWmPaint
         ' takes effect only when UserPaint is also set.
         Me.SetStyle(ControlStyles.DoubleBuffer, True)
@@ -105,7 +105,7 @@ Partial Public Class data
                 ' just that character, and Mid never raises.
                 If K225DataSet.tb.Rows(i).Item(2).ToString = Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 1, 2) Then
                     K225DataSet.tb.Rows(i).Item(3) = "×"
-                ElseIf K225DataSet.tb.Rows(i).Item(2).ToString <> Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 1, 2) Then
+                Else
                     K225DataSet.tb.Rows(i).Item(3) = "√"
                 End If
             End If
@@ -131,7 +131,7 @@ Partial Public Class data
                 ' never equals a non-empty answer, so such rows always take the second branch.
                 If K225DataSet.tb.Rows(i).Item(4).ToString = Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 7, 2) Then
                     K225DataSet.tb.Rows(i).Item(5) = "×"
-                ElseIf K225DataSet.tb.Rows(i).Item(4).ToString <> Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 7, 2) Then
+                Else
                     K225DataSet.tb.Rows(i).Item(5) = "√"
                 End If
             End If
