@@ -16,7 +16,7 @@ Partial Public Class Fm1
         ia = Val(Cbx_aca.Text) : ib = Val(Cbx_acb.Text)
         Dim ll, i1, i2, i3 As Integer
         For ll = 0 To Dview.RowCount - 1
-            Dim bag As New VB.Collection, i4 As Integer
+            Dim bag As New VB.Collection, ac As Integer
             ' Only i1 < i2 is kept, so this gives the 10 differences of the five numbers.
             For i1 = 1 To 4
                 For i2 = 2 To 5
@@ -25,39 +25,37 @@ Partial Public Class Fm1
                     End If
                 Next
             Next
-            Dim g_int() As Integer : ReDim g_int(bag.Count - 1)
+            Dim diffs() As Integer : ReDim diffs(bag.Count - 1)
             For i3 = 0 To bag.Count - 1
                 ' A VB Collection is 1-based, so item i3 + 1 fills slot i3.
-                g_int(i3) = bag(i3 + 1)
+                diffs(i3) = bag(i3 + 1)
             Next
             ' The count from F_sort_delditto less 4; for 1,2,3,4,5 the differences 1 to 4 give 4 -
             ' 4 = 0.
-            i4 = F_sort_delditto(g_int).count - 4
-            If i4 < ia Or i4 > ib Then Dview.Rows(ll).Cells(6).Value = Dview.Rows(ll).Cells(6).Value + 1
+            ac = F_sort_delditto(diffs).count - 4
+            If ac < ia Or ac > ib Then Dview.Rows(ll).Cells(6).Value = Dview.Rows(ll).Cells(6).Value + 1
         Next
     End Sub
 
     Public Sub s_cal_zuheabc()
-        Dim ll, i3, i4 As Integer
-        Dim i5 As Integer
-        Dim i6 As Integer
+        Dim ll, i3, hitsA, hitsB, hitsC As Integer
         Dim a1, a2, b1, b2, c1, c2 As Integer
         a1 = Val(lb_kzuhea1.Text) : a2 = Val(lb_kzuhea2.Text)
         b1 = Val(lb_kzuheb1.Text) : b2 = Val(lb_kzuheb2.Text)
         c1 = Val(lb_kzuhec1.Text) : c2 = Val(lb_kzuhec2.Text)
         For ll = 0 To Dview.RowCount - 1
-            i5 = 0 : i6 = 0 : i4 = 0
+            hitsA = 0 : hitsB = 0 : hitsC = 0
             For i3 = 1 To 5
                 ' A count of 2 means both numbers of that pair are in the row.
-                If Val(Dview.Rows(ll).Cells(i3).Value) = a1 Or Val(Dview.Rows(ll).Cells(i3).Value) = a2 Then i5 = i5 + 1
-                If Val(Dview.Rows(ll).Cells(i3).Value) = b1 Or Val(Dview.Rows(ll).Cells(i3).Value) = b2 Then i6 = i6 + 1
-                If Val(Dview.Rows(ll).Cells(i3).Value) = c1 Or Val(Dview.Rows(ll).Cells(i3).Value) = c2 Then i4 = i4 + 1
+                If Val(Dview.Rows(ll).Cells(i3).Value) = a1 Or Val(Dview.Rows(ll).Cells(i3).Value) = a2 Then hitsA = hitsA + 1
+                If Val(Dview.Rows(ll).Cells(i3).Value) = b1 Or Val(Dview.Rows(ll).Cells(i3).Value) = b2 Then hitsB = hitsB + 1
+                If Val(Dview.Rows(ll).Cells(i3).Value) = c1 Or Val(Dview.Rows(ll).Cells(i3).Value) = c2 Then hitsC = hitsC + 1
             Next
             ' A ticked box turns that pair's rule off; each pair adds its own point, up to 3 in
             ' all.
-            If Chk_cal_kzuhea.Checked = False AndAlso i5 = 2 Then Dview.Rows(ll).Cells(6).Value = Dview.Rows(ll).Cells(6).Value + 1
-            If Chk_cal_kzuheb.Checked = False AndAlso i6 = 2 Then Dview.Rows(ll).Cells(6).Value = Dview.Rows(ll).Cells(6).Value + 1
-            If Chk_cal_kzuhec.Checked = False AndAlso i4 = 2 Then Dview.Rows(ll).Cells(6).Value = Dview.Rows(ll).Cells(6).Value + 1
+            If Chk_cal_kzuhea.Checked = False AndAlso hitsA = 2 Then Dview.Rows(ll).Cells(6).Value = Dview.Rows(ll).Cells(6).Value + 1
+            If Chk_cal_kzuheb.Checked = False AndAlso hitsB = 2 Then Dview.Rows(ll).Cells(6).Value = Dview.Rows(ll).Cells(6).Value + 1
+            If Chk_cal_kzuhec.Checked = False AndAlso hitsC = 2 Then Dview.Rows(ll).Cells(6).Value = Dview.Rows(ll).Cells(6).Value + 1
         Next
     End Sub
 
@@ -66,39 +64,39 @@ Partial Public Class Fm1
         w1 = Val(Lb_w1.Text)
         w2 = Val(Lb_w2.Text)
         w3 = Val(lb_w3.Text)
-        Dim g_int(9) As Integer
+        Dim com24(9) As Integer
         ' Ten two-character numbers are read every three characters, from positions 1, 4, … 28.
-        g_int(0) = Val(Mid(lb_com24.Text, 1, 2))
-        g_int(1) = Val(Mid(lb_com24.Text, 4, 2))
-        g_int(2) = Val(Mid(lb_com24.Text, 7, 2))
-        g_int(3) = Val(Mid(lb_com24.Text, 10, 2))
-        g_int(4) = Val(Mid(lb_com24.Text, 13, 2))
-        g_int(5) = Val(Mid(lb_com24.Text, 16, 2))
-        g_int(6) = Val(Mid(lb_com24.Text, 19, 2))
-        g_int(7) = Val(Mid(lb_com24.Text, 22, 2))
-        g_int(8) = Val(Mid(lb_com24.Text, 25, 2))
-        g_int(9) = Val(Mid(lb_com24.Text, 28, 2))
-        Dim ll, i1, i2, i3 As Integer
+        com24(0) = Val(Mid(lb_com24.Text, 1, 2))
+        com24(1) = Val(Mid(lb_com24.Text, 4, 2))
+        com24(2) = Val(Mid(lb_com24.Text, 7, 2))
+        com24(3) = Val(Mid(lb_com24.Text, 10, 2))
+        com24(4) = Val(Mid(lb_com24.Text, 13, 2))
+        com24(5) = Val(Mid(lb_com24.Text, 16, 2))
+        com24(6) = Val(Mid(lb_com24.Text, 19, 2))
+        com24(7) = Val(Mid(lb_com24.Text, 22, 2))
+        com24(8) = Val(Mid(lb_com24.Text, 25, 2))
+        com24(9) = Val(Mid(lb_com24.Text, 28, 2))
+        Dim ll, hits, i2, tails As Integer
         For ll = 0 To Dview.RowCount - 1
-            i1 = 0
-            i3 = 0
+            hits = 0
+            tails = 0
             For i2 = 1 To 5
                 For i = 0 To 9
-                    ' A number listed twice in g_int is counted twice.
-                    If Val(Dview.Rows(ll).Cells(i2).Value) = g_int(i) Then
-                        i1 = i1 + 1
+                    ' A number listed twice in com24 is counted twice.
+                    If Val(Dview.Rows(ll).Cells(i2).Value) = com24(i) Then
+                        hits = hits + 1
                     End If
                 Next
                 ' n - Int(n / 10) * 10 is the last digit, e.g. 27 gives 7.
                 If Val(Dview.Rows(ll).Cells(i2).Value) - Int(Val(Dview.Rows(ll).Cells(i2).Value) / 10) * 10 = w1 _
                     Or Val(Dview.Rows(ll).Cells(i2).Value) - Int(Val(Dview.Rows(ll).Cells(i2).Value) / 10) * 10 = w2 _
                     Or Val(Dview.Rows(ll).Cells(i2).Value) - Int(Val(Dview.Rows(ll).Cells(i2).Value) / 10) * 10 = w3 Then
-                    i3 = i3 + 1
+                    tails = tails + 1
                 End If
             Next
-            If Chk_cal_comwei.Checked = False And i3 = 0 Then Dview.Rows(ll).Cells(6).Value = Dview.Rows(ll).Cells(6).Value + 1
+            If Chk_cal_comwei.Checked = False And tails = 0 Then Dview.Rows(ll).Cells(6).Value = Dview.Rows(ll).Cells(6).Value + 1
             ' Two to four favoured numbers in the row avoid the point.
-            If Chk_cal_com24.Checked = False And (i1 < 2 Or i1 > 4) Then Dview.Rows(ll).Cells(6).Value = Dview.Rows(ll).Cells(6).Value + 1
+            If Chk_cal_com24.Checked = False And (hits < 2 Or hits > 4) Then Dview.Rows(ll).Cells(6).Value = Dview.Rows(ll).Cells(6).Value + 1
         Next
     End Sub
 #End Region

@@ -124,33 +124,33 @@ Partial Public Class Fm1
     ''' </summary>
     Public Sub s_chkcalresult_sel(ByVal s As System.Windows.Forms.CheckBox)
         'step：指定怀疑的开奖啥值...
-        Dim chack() As System.Windows.Forms.CheckBox = New System.Windows.Forms.CheckBox(11) {}
-        chack(0) = Me.Chk_cal_first
-        chack(1) = Me.Chk_cal_mod
-        chack(2) = Me.Chk_cal_end
-        chack(3) = Me.Chk_cal_hewei
-        chack(4) = Me.Chk_cal_swh
-        chack(5) = Me.Chk_cal_24ca
-        chack(6) = Me.Chk_cal_comwei
-        chack(7) = Me.Chk_cal_killsn
-        chack(8) = Me.Chk_cal_kzuhea
-        chack(9) = Me.Chk_cal_kzuheb
-        chack(10) = Me.Chk_cal_kzuhec
-        chack(11) = Me.Chk_cal_com24
+        Dim checks() As System.Windows.Forms.CheckBox = New System.Windows.Forms.CheckBox(11) {}
+        checks(0) = Me.Chk_cal_first
+        checks(1) = Me.Chk_cal_mod
+        checks(2) = Me.Chk_cal_end
+        checks(3) = Me.Chk_cal_hewei
+        checks(4) = Me.Chk_cal_swh
+        checks(5) = Me.Chk_cal_24ca
+        checks(6) = Me.Chk_cal_comwei
+        checks(7) = Me.Chk_cal_killsn
+        checks(8) = Me.Chk_cal_kzuhea
+        checks(9) = Me.Chk_cal_kzuheb
+        checks(10) = Me.Chk_cal_kzuhec
+        checks(11) = Me.Chk_cal_com24
 
         Dim iok As Integer = 0  '已经选定怀疑的开奖啥值..
         Dim j As Integer = 0
         For j = 0 To 11
-            If (chack(j).Checked) Then
+            If (checks(j).Checked) Then
                 iok = iok + 1
             End If
         Next j
 
         ' The Equals chain limits only boxes from this list; any other CheckBox passed in is never
         ' unticked here.
-        If (iok > 2 And (Equals(s, chack(0)) Or Equals(s, chack(1)) Or Equals(s, chack(2)) Or Equals(s, chack(3)) _
-            Or Equals(s, chack(4)) Or Equals(s, chack(5)) Or Equals(s, chack(6)) Or Equals(s, chack(7)) _
-            Or Equals(s, chack(8)) Or Equals(s, chack(9)) Or Equals(s, chack(10)) Or Equals(s, chack(11)))) Then
+        If (iok > 2 And (Equals(s, checks(0)) Or Equals(s, checks(1)) Or Equals(s, checks(2)) Or Equals(s, checks(3)) _
+            Or Equals(s, checks(4)) Or Equals(s, checks(5)) Or Equals(s, checks(6)) Or Equals(s, checks(7)) _
+            Or Equals(s, checks(8)) Or Equals(s, checks(9)) Or Equals(s, checks(10)) Or Equals(s, checks(11)))) Then
             MsgBox("提醒:" & vbCrLf & _
                 "   最多仅允许怀疑二项," & vbCrLf & "   如果选择过多就没有意义了!", MsgBoxStyle.Exclamation, "谨慎操作...")
             s.Checked = False
@@ -161,23 +161,23 @@ Partial Public Class Fm1
     ''' </summary>
     Public Sub s_chkcalresult_cln()
         'step：清除指定怀疑的开奖啥值...
-        Dim chack() As System.Windows.Forms.CheckBox = New System.Windows.Forms.CheckBox(11) {}
-        chack(0) = Me.Chk_cal_first
-        chack(1) = Me.Chk_cal_mod
-        chack(2) = Me.Chk_cal_end
-        chack(3) = Me.Chk_cal_hewei
-        chack(4) = Me.Chk_cal_swh
-        chack(5) = Me.Chk_cal_24ca
-        chack(6) = Me.Chk_cal_comwei
-        chack(7) = Me.Chk_cal_killsn
-        chack(8) = Me.Chk_cal_kzuhea
-        chack(9) = Me.Chk_cal_kzuheb
-        chack(10) = Me.Chk_cal_kzuhec
-        chack(11) = Me.Chk_cal_com24
+        Dim checks() As System.Windows.Forms.CheckBox = New System.Windows.Forms.CheckBox(11) {}
+        checks(0) = Me.Chk_cal_first
+        checks(1) = Me.Chk_cal_mod
+        checks(2) = Me.Chk_cal_end
+        checks(3) = Me.Chk_cal_hewei
+        checks(4) = Me.Chk_cal_swh
+        checks(5) = Me.Chk_cal_24ca
+        checks(6) = Me.Chk_cal_comwei
+        checks(7) = Me.Chk_cal_killsn
+        checks(8) = Me.Chk_cal_kzuhea
+        checks(9) = Me.Chk_cal_kzuheb
+        checks(10) = Me.Chk_cal_kzuhec
+        checks(11) = Me.Chk_cal_com24
 
         Dim j As Integer = 0
         For j = 0 To 11
-            chack(j).Checked = False
+            checks(j).Checked = False
         Next
     End Sub
     ''' <summary>

@@ -79,7 +79,7 @@ Partial Public Class data
         lbry(69) = lb_swh_dx
         lbry(70) = Lb_swh_012
 
-        ' Every case sets all 71 labels, so the groups never mix. Any other value of s leaves
+        ' Every case sets all 71 lbry, so the groups never mix. Any other value of s leaves
         ' visibility as it was.
         Select Case s
             Case 1 ' 计算类别
@@ -259,11 +259,11 @@ Partial Public Class data
                     ' ToString on a DBNull result gives "", so a row with no stored result takes
                     ' the no-prompt branch.
                     If K225DataSet.tb.FindBysnID(ISSUE).Item(1).ToString <> "" Then
-                        Dim rssutt As MsgBoxResult = MsgBox("提醒:" & vbNewLine & vbNewLine & _
+                        Dim reply As MsgBoxResult = MsgBox("提醒:" & vbNewLine & vbNewLine & _
                                                             "数据表的相同期号中已有开奖结果数据," & vbNewLine & _
                                                             "如果保存,则新结果会覆盖旧的!" & vbNewLine & vbNewLine & _
                                                             "保存请按‘确定’,否则请按‘取消’!", vbCritical + vbOKCancel, "谨慎操作...")
-                        If rssutt = MsgBoxResult.Ok Then
+                        If reply = MsgBoxResult.Ok Then
                             With K225DataSet.tb.FindBysnID(ISSUE)
                                 ' "#00" pads to two digits, e.g. 3, 7, 12, 18, 22 becomes "03 07
                                 ' 12 18 22".

@@ -20,27 +20,27 @@ Partial Public Class data
                 K225DataSet.tb.Rows(i).Item(28) = ""
             End If
             If K225DataSet.tb.Rows(i).Item(1).ToString <> "" And K225DataSet.tb.Rows(i).Item(26).ToString <> "" Then
-                Dim k(9) As String
+                Dim com24(9) As String
                 ' Column 26 is read as ten two-digit fields three characters apart, so it needs at
                 ' least 29 characters. Column 1 below holds five such fields in 14 characters.
-                k(0) = Mid(K225DataSet.tb.Rows(i).Item(26).ToString, 1, 2)
-                k(1) = Mid(K225DataSet.tb.Rows(i).Item(26).ToString, 4, 2)
-                k(2) = Mid(K225DataSet.tb.Rows(i).Item(26).ToString, 7, 2)
-                k(3) = Mid(K225DataSet.tb.Rows(i).Item(26).ToString, 10, 2)
-                k(4) = Mid(K225DataSet.tb.Rows(i).Item(26).ToString, 13, 2)
-                k(5) = Mid(K225DataSet.tb.Rows(i).Item(26).ToString, 16, 2)
-                k(6) = Mid(K225DataSet.tb.Rows(i).Item(26).ToString, 19, 2)
-                k(7) = Mid(K225DataSet.tb.Rows(i).Item(26).ToString, 22, 2)
-                k(8) = Mid(K225DataSet.tb.Rows(i).Item(26).ToString, 25, 2)
-                k(9) = Mid(K225DataSet.tb.Rows(i).Item(26).ToString, 28, 2)
-                Dim a(4) As String
-                a(0) = Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 1, 2)
-                a(1) = Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 4, 2)
-                a(2) = Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 7, 2)
-                a(3) = Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 10, 2)
-                a(4) = Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 13, 2)
-                Dim count1, j, k1 As Integer
-                count1 = 0
+                com24(0) = Mid(K225DataSet.tb.Rows(i).Item(26).ToString, 1, 2)
+                com24(1) = Mid(K225DataSet.tb.Rows(i).Item(26).ToString, 4, 2)
+                com24(2) = Mid(K225DataSet.tb.Rows(i).Item(26).ToString, 7, 2)
+                com24(3) = Mid(K225DataSet.tb.Rows(i).Item(26).ToString, 10, 2)
+                com24(4) = Mid(K225DataSet.tb.Rows(i).Item(26).ToString, 13, 2)
+                com24(5) = Mid(K225DataSet.tb.Rows(i).Item(26).ToString, 16, 2)
+                com24(6) = Mid(K225DataSet.tb.Rows(i).Item(26).ToString, 19, 2)
+                com24(7) = Mid(K225DataSet.tb.Rows(i).Item(26).ToString, 22, 2)
+                com24(8) = Mid(K225DataSet.tb.Rows(i).Item(26).ToString, 25, 2)
+                com24(9) = Mid(K225DataSet.tb.Rows(i).Item(26).ToString, 28, 2)
+                Dim drawn(4) As String
+                drawn(0) = Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 1, 2)
+                drawn(1) = Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 4, 2)
+                drawn(2) = Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 7, 2)
+                drawn(3) = Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 10, 2)
+                drawn(4) = Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 13, 2)
+                Dim hits, j, k1 As Integer
+                hits = 0
                 j = 0
                 Do
                     k1 = 0
@@ -48,24 +48,24 @@ Partial Public Class data
                         ' This is a plain string compare, so "05" and "5" do not match. A number
                         ' repeated in column 1 counts once for each copy. Example: five numbers of
                         ' which 05 and 12 appear in column 26 give 2.
-                        If a(k1) = k(j) Then
-                            count1 += 1
+                        If drawn(k1) = com24(j) Then
+                            hits += 1
                         End If
                         k1 += 1
                     Loop Until k1 > 4
                     j += 1
                 Loop Until j > 9
-                K225DataSet.tb.Rows(i).Item(27) = count1
+                K225DataSet.tb.Rows(i).Item(27) = hits
                 ' A count of 2 or more is shown in red. This assumes grid row i displays table row
                 ' i.
-                If count1 < 2 Then
+                If hits < 2 Then
                     TbDataGridView.Rows(i).Cells(27).Style.ForeColor = Color.Black
                 Else : TbDataGridView.Rows(i).Cells(27).Style.ForeColor = Color.Red
                 End If
                 ' A count of 0 or 1 gives "×", 2 or 3 gives "√", and 4 or 5 gives "★".
-                If count1 > 1 And count1 < 4 Then
+                If hits > 1 And hits < 4 Then
                     K225DataSet.tb.Rows(i).Item(28) = "√"
-                ElseIf count1 > 3 Then
+                ElseIf hits > 3 Then
                     K225DataSet.tb.Rows(i).Item(28) = "★"
                 Else : K225DataSet.tb.Rows(i).Item(28) = "×"
                 End If
@@ -79,41 +79,41 @@ Partial Public Class data
     ''' <remarks></remarks>
     Public Sub s_yn_worry()
         For i = 0 To K225DataSet.tb.Rows.Count - 1
-            Dim k(11) As String
-            k(0) = K225DataSet.tb.Rows(i).Item(3).ToString
-            k(1) = K225DataSet.tb.Rows(i).Item(5).ToString
-            k(2) = K225DataSet.tb.Rows(i).Item(7).ToString
-            k(3) = K225DataSet.tb.Rows(i).Item(9).ToString
-            k(4) = K225DataSet.tb.Rows(i).Item(11).ToString
-            k(5) = K225DataSet.tb.Rows(i).Item(13).ToString
-            k(6) = K225DataSet.tb.Rows(i).Item(16).ToString
-            k(7) = K225DataSet.tb.Rows(i).Item(19).ToString
-            k(8) = K225DataSet.tb.Rows(i).Item(21).ToString
-            k(9) = K225DataSet.tb.Rows(i).Item(23).ToString
-            k(10) = K225DataSet.tb.Rows(i).Item(25).ToString
+            Dim marks(11) As String
+            marks(0) = K225DataSet.tb.Rows(i).Item(3).ToString
+            marks(1) = K225DataSet.tb.Rows(i).Item(5).ToString
+            marks(2) = K225DataSet.tb.Rows(i).Item(7).ToString
+            marks(3) = K225DataSet.tb.Rows(i).Item(9).ToString
+            marks(4) = K225DataSet.tb.Rows(i).Item(11).ToString
+            marks(5) = K225DataSet.tb.Rows(i).Item(13).ToString
+            marks(6) = K225DataSet.tb.Rows(i).Item(16).ToString
+            marks(7) = K225DataSet.tb.Rows(i).Item(19).ToString
+            marks(8) = K225DataSet.tb.Rows(i).Item(21).ToString
+            marks(9) = K225DataSet.tb.Rows(i).Item(23).ToString
+            marks(10) = K225DataSet.tb.Rows(i).Item(25).ToString
             ' Column 28 is written by s_yn_come24, so that routine must run before this one.
-            k(11) = K225DataSet.tb.Rows(i).Item(28).ToString
+            marks(11) = K225DataSet.tb.Rows(i).Item(28).ToString
 
-            Dim count1, count2, j As Integer
-            count1 = 0
-            count2 = 0
+            Dim blanks, wrongs, j As Integer
+            blanks = 0
+            wrongs = 0
             ' Any empty mark among these twelve columns leaves column 29 empty. Otherwise column
             ' 29 holds the number of "×" marks, or "?" when column 1 is empty.
             For j = 0 To 11
-                If k(j) = "" Then
-                    count1 += 1
+                If marks(j) = "" Then
+                    blanks += 1
                 End If
-                If k(j) = "×" Then
-                    count2 += 1
+                If marks(j) = "×" Then
+                    wrongs += 1
                 End If
             Next
 
-            If count1 > 0 Then K225DataSet.tb.Rows(i).Item(29) = ""
-            If count1 = 0 Then
+            If blanks > 0 Then K225DataSet.tb.Rows(i).Item(29) = ""
+            If blanks = 0 Then
                 If K225DataSet.tb.Rows(i).Item(1).ToString = "" Then
                     K225DataSet.tb.Rows(i).Item(29) = "?"
                 Else
-                    K225DataSet.tb.Rows(i).Item(29) = count2.ToString
+                    K225DataSet.tb.Rows(i).Item(29) = wrongs.ToString
                 End If
             End If
         Next
@@ -170,43 +170,43 @@ Partial Public Class data
         ga(15) = My.Resources.Resources.ji
 
         For h = 0 To K225DataSet.tb.Rows.Count - 1 '行数
-            Dim ka, ki, ge, k, x, y, p, o, n, m, wei, wei2, zh, ween, swh As Integer
+            Dim n1, n2, n3, n4, n5, hewei, swh, hewei_jr, swh_jr, hewei_zh, swh_zh, hewei_dx, swh_dx, hewei_012, swh_012 As Integer
 
-            ka = Val(Mid(K225DataSet.tb.Rows(h).Item(1).ToString, 1, 2))
-            ki = Val(Mid(K225DataSet.tb.Rows(h).Item(1).ToString, 4, 2))
-            ge = Val(Mid(K225DataSet.tb.Rows(h).Item(1).ToString, 7, 2))
-            x = Val(Mid(K225DataSet.tb.Rows(h).Item(1).ToString, 10, 2))
-            y = Val(Mid(K225DataSet.tb.Rows(h).Item(1).ToString, 13, 2))
+            n1 = Val(Mid(K225DataSet.tb.Rows(h).Item(1).ToString, 1, 2))
+            n2 = Val(Mid(K225DataSet.tb.Rows(h).Item(1).ToString, 4, 2))
+            n3 = Val(Mid(K225DataSet.tb.Rows(h).Item(1).ToString, 7, 2))
+            n4 = Val(Mid(K225DataSet.tb.Rows(h).Item(1).ToString, 10, 2))
+            n5 = Val(Mid(K225DataSet.tb.Rows(h).Item(1).ToString, 13, 2))
             ' Last digit of the sum of the five numbers, 0 to 9. Example: 03+11+17+20+22 = 73
             ' gives 3.
-            ween = ka + ki + ge + x + y - Int((ka + ki + ge + x + y) / 10) * 10 '万位算整
+            hewei = n1 + n2 + n3 + n4 + n5 - Int((n1 + n2 + n3 + n4 + n5) / 10) * 10
             ' Last digit of the first number plus the fifth. Example: 03+22 = 25 gives 5.
-            swh = ka + y - Int((ka + y) / 10) * 10
+            swh = n1 + n5 - Int((n1 + n5) / 10) * 10
             ' Values 0 to 2, drawn with the digit images ga(0) to ga(2).
-            wei = ween Mod 3
-            wei2 = swh Mod 3
+            hewei_012 = hewei Mod 3
+            swh_012 = swh Mod 3
             ' Parity 0 or 1 selects ga(14) or ga(15).
-            m = ween Mod 2
-            o = swh Mod 2
-            ' Digits 5 to 9 give 1 and 0 to 4 give 0; the image is then ga(10 + k).
-            If ween > 4 Then
-                k = 1
-            Else : k = 0
+            hewei_jr = hewei Mod 2
+            swh_jr = swh Mod 2
+            ' Digits 5 to 9 give 1 and 0 to 4 give 0; the image is then ga(10 + hewei_dx).
+            If hewei > 4 Then
+                hewei_dx = 1
+            Else : hewei_dx = 0
             End If
             If swh > 4 Then
-                n = 1
-            Else : n = 0
+                swh_dx = 1
+            Else : swh_dx = 0
             End If
 
             ' Digits 1, 2, 3, 5 and 7 give 1 and every other digit gives 0; the image is then
-            ' ga(12 + zh).
-            If ween = 1 Or ween = 2 Or ween = 3 Or ween = 5 Or ween = 7 Then
-                zh = 1
-            Else : zh = 0
+            ' ga(12 + hewei_zh).
+            If hewei = 1 Or hewei = 2 Or hewei = 3 Or hewei = 5 Or hewei = 7 Then
+                hewei_zh = 1
+            Else : hewei_zh = 0
             End If
             If swh = 1 Or swh = 2 Or swh = 3 Or swh = 5 Or swh = 7 Then
-                p = 1
-            Else : p = 0
+                swh_zh = 1
+            Else : swh_zh = 0
             End If
             '下行是已开号的显示
             If s = 1 Then
@@ -215,39 +215,39 @@ Partial Public Class data
                 If K225DataSet.tb.Rows(h).Item(1).ToString <> "" Then
                     ' Each group of columns has one cell per possible value. Only the cell equal
                     ' to the value gets an image, and the others are cleared, so a rerun leaves no
-                    ' stale marks. Columns 39 to 48 hold digits 0 to 9, 30-31 parity, 32-33 zh,
-                    ' 34-35 k and 36-38 wei.
+                    ' stale marks. Columns 39 to 48 hold digits 0 to 9, 30-31 hewei_jr, 32-33
+                    ' hewei_zh, 34-35 hewei_dx and 36-38 hewei_012.
                     For i = 39 To 48
-                        If i - 39 = ween Then
-                            TbDataGridView.Rows(h).Cells(i).Value = ga(ween)
+                        If i - 39 = hewei Then
+                            TbDataGridView.Rows(h).Cells(i).Value = ga(hewei)
                         Else
                             TbDataGridView.Rows(h).Cells(i).Value = Nothing
                         End If
                     Next
                     For i = 30 To 31
-                        If i - 30 = m Then
-                            TbDataGridView.Rows(h).Cells(i).Value = ga(m + 14)
+                        If i - 30 = hewei_jr Then
+                            TbDataGridView.Rows(h).Cells(i).Value = ga(hewei_jr + 14)
                         Else
                             TbDataGridView.Rows(h).Cells(i).Value = Nothing
                         End If
                     Next
                     For i = 32 To 33
-                        If i - 32 = zh Then
-                            TbDataGridView.Rows(h).Cells(i).Value = ga(zh + 12)
+                        If i - 32 = hewei_zh Then
+                            TbDataGridView.Rows(h).Cells(i).Value = ga(hewei_zh + 12)
                         Else
                             TbDataGridView.Rows(h).Cells(i).Value = Nothing
                         End If
                     Next
                     For i = 34 To 35
-                        If i - 34 = k Then
-                            TbDataGridView.Rows(h).Cells(i).Value = ga(k + 10)
+                        If i - 34 = hewei_dx Then
+                            TbDataGridView.Rows(h).Cells(i).Value = ga(hewei_dx + 10)
                         Else
                             TbDataGridView.Rows(h).Cells(i).Value = Nothing
                         End If
                     Next
                     For i = 36 To 38
-                        If i - 36 = wei Then
-                            TbDataGridView.Rows(h).Cells(i).Value = ga(wei)
+                        If i - 36 = hewei_012 Then
+                            TbDataGridView.Rows(h).Cells(i).Value = ga(hewei_012)
                         Else
                             TbDataGridView.Rows(h).Cells(i).Value = Nothing
                         End If
@@ -255,8 +255,8 @@ Partial Public Class data
                 End If
             ElseIf s = 2 Then
                 If K225DataSet.tb.Rows(h).Item(1).ToString <> "" Then
-                    ' Same layout for swh: 71 to 80 the digit, 81-82 parity, 83-84 p, 85-86 n,
-                    ' 87-89 wei2.
+                    ' Same layout for swh: 71 to 80 the digit, 81-82 swh_jr, 83-84 swh_zh, 85-86
+                    ' swh_dx, 87-89 swh_012.
                     For i = 71 To 80
                         If i - 71 = swh Then
                             TbDataGridView.Rows(h).Cells(i).Value = ga(swh)
@@ -265,29 +265,29 @@ Partial Public Class data
                         End If
                     Next
                     For i = 81 To 82
-                        If i - 81 = o Then
-                            TbDataGridView.Rows(h).Cells(i).Value = ga(o + 14)
+                        If i - 81 = swh_jr Then
+                            TbDataGridView.Rows(h).Cells(i).Value = ga(swh_jr + 14)
                         Else
                             TbDataGridView.Rows(h).Cells(i).Value = Nothing
                         End If
                     Next
                     For i = 83 To 84
-                        If i - 83 = p Then
-                            TbDataGridView.Rows(h).Cells(i).Value = ga(p + 12)
+                        If i - 83 = swh_zh Then
+                            TbDataGridView.Rows(h).Cells(i).Value = ga(swh_zh + 12)
                         Else
                             TbDataGridView.Rows(h).Cells(i).Value = Nothing
                         End If
                     Next
                     For i = 85 To 86
-                        If i - 85 = n Then
-                            TbDataGridView.Rows(h).Cells(i).Value = ga(n + 10)
+                        If i - 85 = swh_dx Then
+                            TbDataGridView.Rows(h).Cells(i).Value = ga(swh_dx + 10)
                         Else
                             TbDataGridView.Rows(h).Cells(i).Value = Nothing
                         End If
                     Next
                     For i = 87 To 89
-                        If i - 87 = wei2 Then
-                            TbDataGridView.Rows(h).Cells(i).Value = ga(wei2)
+                        If i - 87 = swh_012 Then
+                            TbDataGridView.Rows(h).Cells(i).Value = ga(swh_012)
                         Else
                             TbDataGridView.Rows(h).Cells(i).Value = Nothing
                         End If
@@ -427,7 +427,7 @@ Partial Public Class data
         mi(20) = My.Resources.Resources.disred20
         mi(21) = My.Resources.Resources.disred21
         mi(22) = My.Resources.Resources.disred22
-        ' Starting miss count for each number 1 to 22 before the first row; index 0 is unused.
+        ' Starting yi count for each number 1 to 22 before the first row; index 0 is unused.
         ' Example: yi(8) starts at 13, so after two rows without 8 its cell shows ga(15).
         Dim yi(22) As Integer
         yi(1) = 0
@@ -456,24 +456,24 @@ Partial Public Class data
         ' order. Rows with nothing in column 1 are skipped and do not advance any count.
         For h = 0 To K225DataSet.tb.Rows.Count - 1 '行数
             If K225DataSet.tb.Rows(h).Item(1).ToString <> "" Then
-                Dim yi1(5) As Integer
+                Dim drawn(5) As Integer
                 ' Numbers outside 1 to 22, and text that Val reads as 0, match no column and are
                 ' ignored.
-                yi1(1) = Val(Mid(K225DataSet.tb.Rows(h).Item(1).ToString, 1, 2))
-                yi1(2) = Val(Mid(K225DataSet.tb.Rows(h).Item(1).ToString, 4, 2))
-                yi1(3) = Val(Mid(K225DataSet.tb.Rows(h).Item(1).ToString, 7, 2))
-                yi1(4) = Val(Mid(K225DataSet.tb.Rows(h).Item(1).ToString, 10, 2))
-                yi1(5) = Val(Mid(K225DataSet.tb.Rows(h).Item(1).ToString, 13, 2))
+                drawn(1) = Val(Mid(K225DataSet.tb.Rows(h).Item(1).ToString, 1, 2))
+                drawn(2) = Val(Mid(K225DataSet.tb.Rows(h).Item(1).ToString, 4, 2))
+                drawn(3) = Val(Mid(K225DataSet.tb.Rows(h).Item(1).ToString, 7, 2))
+                drawn(4) = Val(Mid(K225DataSet.tb.Rows(h).Item(1).ToString, 10, 2))
+                drawn(5) = Val(Mid(K225DataSet.tb.Rows(h).Item(1).ToString, 13, 2))
                 For i = 1 To 22
                     For k1 = 1 To 5
-                        If yi1(k1) = i Then
+                        If drawn(k1) = i Then
                             ' A drawn number resets its count and gets the red image in column i +
                             ' 48, so numbers 1 to 22 fill columns 49 to 70.
                             yi(i) = 0
-                            TbDataGridView.Rows(h).Cells(i + 48).Value = mi(yi1(k1))
+                            TbDataGridView.Rows(h).Cells(i + 48).Value = mi(drawn(k1))
                         End If
                     Next k1
-                    If yi1(1) <> i And yi1(2) <> i And yi1(3) <> i And yi1(4) <> i And yi1(5) <> i Then
+                    If drawn(1) <> i And drawn(2) <> i And drawn(3) <> i And drawn(4) <> i And drawn(5) <> i Then
                         yi(i) += 1
                         ' Every count above 100 shares the last image, because ga only reaches
                         ' index 101.
@@ -495,19 +495,19 @@ Partial Public Class data
     Public Sub s_btn_hidden(ByVal s As Integer)
         ' Index 0 is unused so that the button index equals the view number s used by
         ' s_btn_releas.
-        Dim kai(5) As Button
-        kai(1) = Btn_d_changgui
-        kai(2) = Btn_d_kzuhe
-        kai(3) = Btn_d_wei
-        kai(4) = btn_d_swh
-        kai(5) = btn_d_award
+        Dim buttons(5) As Button
+        buttons(1) = Btn_d_changgui
+        buttons(2) = Btn_d_kzuhe
+        buttons(3) = Btn_d_wei
+        buttons(4) = btn_d_swh
+        buttons(5) = btn_d_award
 
         For i = 1 To 5
             ' The disabled button marks the current view, which s_btn_station reads back. An s
             ' outside 1 to 5 enables all five buttons.
             If i = s Then
-                kai(i).Enabled = False
-            Else : kai(i).Enabled = True
+                buttons(i).Enabled = False
+            Else : buttons(i).Enabled = True
             End If
         Next
     End Sub
@@ -516,15 +516,15 @@ Partial Public Class data
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub s_btn_station()
-        Dim kai(5) As Button
-        kai(1) = Btn_d_changgui
-        kai(2) = Btn_d_kzuhe
-        kai(3) = Btn_d_wei
-        kai(4) = btn_d_swh
-        kai(5) = btn_d_award
+        Dim buttons(5) As Button
+        buttons(1) = Btn_d_changgui
+        buttons(2) = Btn_d_kzuhe
+        buttons(3) = Btn_d_wei
+        buttons(4) = btn_d_swh
+        buttons(5) = btn_d_award
         For i = 1 To 5
             ' If no button is disabled, no view is redrawn.
-            If kai(i).Enabled = False Then
+            If buttons(i).Enabled = False Then
                 s_btn_releas(i)
             End If
         Next
