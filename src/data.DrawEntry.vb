@@ -82,7 +82,7 @@ Partial Public Class data
         ' Every case sets all 71 lbry, so the groups never mix. Any other value of s leaves
         ' visibility as it was.
         Select Case s
-            Case 1 ' 计算类别
+            Case 1 ' 常规
                 For i = 0 To 10
                     lbry(i).Visible = True
                 Next
@@ -90,7 +90,7 @@ Partial Public Class data
                     lbry(i).Visible = False
                 Next
 
-            Case 2 ' 数字组分
+            Case 2 ' 组合
                 For i = 0 To 10
                     lbry(i).Visible = False
                 Next
@@ -100,7 +100,7 @@ Partial Public Class data
                 For i = 18 To 70
                     lbry(i).Visible = False
                 Next
-            Case 3 ' 数字组分
+            Case 3 ' 和尾走势
                 For i = 0 To 17
                     lbry(i).Visible = False
                 Next
@@ -110,7 +110,7 @@ Partial Public Class data
                 For i = 33 To 70
                     lbry(i).Visible = False
                 Next
-            Case 4 ' 珊瑚
+            Case 4 ' 首尾合走势
                 ' Lb_zshi_red (55) belongs with the lb_z01 to lb_z22 block, so it shows only in
                 ' case 5.
                 For i = 0 To 55
@@ -120,7 +120,7 @@ Partial Public Class data
                     lbry(i).Visible = True
                 Next
 
-            Case 5 ' 偏码
+            Case 5 ' 遗漏
                 For i = 0 To 32
                     lbry(i).Visible = False
                 Next
@@ -140,14 +140,14 @@ Partial Public Class data
     Public Sub s_dis_item(ByVal s As Integer)
         Dim nl_xl As Integer
         Select Case s
-            Case 1 ' 计算类别
+            Case 1 ' 常规
                 For nl_xl = 2 To 19
                     TbDataGridView.Columns(nl_xl).Visible = True
                 Next
                 For nl_xl = 20 To TbDataGridView.Columns.Count - 1
                     TbDataGridView.Columns(nl_xl).Visible = False
                 Next
-            Case 2 ' 数字组分
+            Case 2 ' 组合
                 For nl_xl = 2 To 19
                     TbDataGridView.Columns(nl_xl).Visible = False
                 Next
@@ -159,7 +159,7 @@ Partial Public Class data
                 For nl_xl = 30 To TbDataGridView.Columns.Count - 1
                     TbDataGridView.Columns(nl_xl).Visible = False
                 Next
-            Case 3 ' 数字组分
+            Case 3 ' 和尾走势
                 For nl_xl = 2 To 29
                     TbDataGridView.Columns(nl_xl).Visible = False
                 Next
@@ -169,7 +169,7 @@ Partial Public Class data
                 For nl_xl = 49 To TbDataGridView.Columns.Count - 1
                     TbDataGridView.Columns(nl_xl).Visible = False
                 Next
-            Case 4 ' 珊瑚
+            Case 4 ' 首尾合走势
                 For nl_xl = 2 To 70
                     TbDataGridView.Columns(nl_xl).Visible = False
                 Next
@@ -177,7 +177,7 @@ Partial Public Class data
                     TbDataGridView.Columns(nl_xl).Visible = True
                 Next
 
-            Case 5 ' 偏码
+            Case 5 ' 遗漏
                 For nl_xl = 2 To 48
                     TbDataGridView.Columns(nl_xl).Visible = False
                 Next

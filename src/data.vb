@@ -18,8 +18,7 @@ Partial Public Class data
         Icon = My.Resources.k225
 
         s_btn_releas(1)
-        ' Focus starts on the combo box, so the question number is chosen before any answers are
-        ' typed.
+        ' Focus starts on the combo box, so the period is chosen before any numbers are typed.
         Cbx_d_qnum.Select()
     End Sub
 
@@ -29,7 +28,7 @@ Partial Public Class data
 
     Private Sub Tbxd1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tbx_d_r1.TextChanged
         ' Once the box holds MaxLength characters, focus moves to the next box. SelectAll before
-        ' the move lets new typing replace an answer already there.
+        ' the move lets new typing replace a number already there.
         If Tbx_d_r1.TextLength = Tbx_d_r1.MaxLength Then
             If Tbx_d_r2.Text <> "" Then
                 Tbx_d_r2.SelectAll()
@@ -81,10 +80,10 @@ Partial Public Class data
 
 '-----------------自動採点-------------------------
 
-    '初項
+    '首位
 
     Public Sub s_yn_kfirst()
-        ' Column 1 is the key string, column 2 the first-term answer and column 3 its mark.
+        ' Column 1 holds the draw, column 2 the predicted first number and column 3 its mark.
         ' DBNull.ToString gives "", so a null cell counts as empty. An empty table skips the loop.
         For i = 0 To K225DataSet.tb.Rows.Count - 1
             ' The four tests exclude each other and cover every case, so column 3 is rewritten for
@@ -92,16 +91,16 @@ Partial Public Class data
             If K225DataSet.tb.Rows(i).Item(1).ToString = "" And K225DataSet.tb.Rows(i).Item(2).ToString = "" Then
                 K225DataSet.tb.Rows(i).Item(3) = ""
             End If
-            ' An answer with no key cannot be compared and is marked "?".
+            ' A prediction with no draw cannot be compared and is marked "?".
             If K225DataSet.tb.Rows(i).Item(1).ToString = "" And K225DataSet.tb.Rows(i).Item(2).ToString <> "" Then
                 K225DataSet.tb.Rows(i).Item(3) = "?"
             End If
-            ' A blank answer leaves the mark blank even when a key exists.
+            ' A blank prediction leaves the mark blank even when the draw is in.
             If K225DataSet.tb.Rows(i).Item(1).ToString <> "" And K225DataSet.tb.Rows(i).Item(2).ToString = "" Then
                 K225DataSet.tb.Rows(i).Item(3) = ""
             End If
             If K225DataSet.tb.Rows(i).Item(1).ToString <> "" And K225DataSet.tb.Rows(i).Item(2).ToString <> "" Then
-                ' Mid is 1-based and takes characters 1–2 of the key. A one-character key yields
+                ' Mid is 1-based and takes characters 1–2 of the draw. A one-character draw yields
                 ' just that character, and Mid never raises.
                 If K225DataSet.tb.Rows(i).Item(2).ToString = Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 1, 2) Then
                     K225DataSet.tb.Rows(i).Item(3) = "×"
@@ -112,10 +111,10 @@ Partial Public Class data
         Next i
     End Sub
 
-    '公差（中間項）
+    '中位
 
     Public Sub s_yn_kmiddle()
-        ' These are the same rules as s_yn_kfirst, applied to answer column 4 and mark column 5.
+        ' These are the same rules as s_yn_kfirst, applied to prediction column 4 and mark column 5.
         For i = 0 To K225DataSet.tb.Rows.Count - 1
             If K225DataSet.tb.Rows(i).Item(1).ToString = "" And K225DataSet.tb.Rows(i).Item(4).ToString = "" Then
                 K225DataSet.tb.Rows(i).Item(5) = ""
@@ -127,8 +126,8 @@ Partial Public Class data
                 K225DataSet.tb.Rows(i).Item(5) = ""
             End If
             If K225DataSet.tb.Rows(i).Item(1).ToString <> "" And K225DataSet.tb.Rows(i).Item(4).ToString <> "" Then
-                ' This compares characters 7–8 of the key. A key shorter than 7 gives "", which
-                ' never equals a non-empty answer, so such rows always take the second branch.
+                ' This compares characters 7–8 of the draw. A draw shorter than 7 gives "", which
+                ' never equals a non-empty prediction, so such rows always take the second branch.
                 If K225DataSet.tb.Rows(i).Item(4).ToString = Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 7, 2) Then
                     K225DataSet.tb.Rows(i).Item(5) = "×"
                 Else
@@ -138,10 +137,10 @@ Partial Public Class data
         Next i
     End Sub
 
-    '公差（末項）
+    '尾位
 
     Public Sub s_yn_kend()
-        ' These are the same rules again, applied to answer column 6 and mark column 7.
+        ' These are the same rules again, applied to prediction column 6 and mark column 7.
         For i = 0 To K225DataSet.tb.Rows.Count - 1
             If K225DataSet.tb.Rows(i).Item(1).ToString = "" And K225DataSet.tb.Rows(i).Item(6).ToString = "" Then
                 K225DataSet.tb.Rows(i).Item(7) = ""
@@ -153,8 +152,8 @@ Partial Public Class data
                 K225DataSet.tb.Rows(i).Item(7) = ""
             End If
             If K225DataSet.tb.Rows(i).Item(1).ToString <> "" And K225DataSet.tb.Rows(i).Item(6).ToString <> "" Then
-                ' This compares characters 13–14 of the key. For example, the key
-                ' "0123456789ABCDEF" gives "CD".
+                ' This compares characters 13–14 of the draw. For example, the draw
+                ' "03 07 12 18 22" gives "22".
                 If K225DataSet.tb.Rows(i).Item(6).ToString = Mid(K225DataSet.tb.Rows(i).Item(1).ToString, 13, 2) Then
                     K225DataSet.tb.Rows(i).Item(7) = "×"
                 Else
@@ -164,11 +163,11 @@ Partial Public Class data
         Next i
     End Sub
 
-    '和尾・首尾合・二四差・杀号・出尾・組合
+    '和尾、首尾合、二四差、杀号、出尾、组合
 
-    ' s_yn_kfirst's cases for answer column c and mark column m: True when the row holds both a draw
-    ' and an answer, which the caller then compares; otherwise the mark is "?" for an answer without
-    ' a draw and "" else.
+    ' s_yn_kfirst's cases for prediction column c and mark column m: True when the row holds both a
+    ' draw and a prediction, which the caller then compares; otherwise the mark is "?" for a
+    ' prediction without a draw and "" else.
     Private Function f_yn_both(ByVal i As Integer, ByVal c As Integer, ByVal m As Integer) As Boolean
         If K225DataSet.tb.Rows(i).Item(1).ToString <> "" And K225DataSet.tb.Rows(i).Item(c).ToString <> "" Then
             Return True
@@ -205,7 +204,7 @@ Partial Public Class data
         Return count
     End Function
 
-    ' Marks column m "×" where the answer in column c equals the value that f gives for the draw.
+    ' Marks column m "×" where the prediction in column c equals the value that f gives for the draw.
     Private Sub s_yn_value(ByVal c As Integer, ByVal m As Integer, ByVal f As Func(Of Integer(), Integer))
         For i = 0 To K225DataSet.tb.Rows.Count - 1
             If f_yn_both(i, c, m) Then
