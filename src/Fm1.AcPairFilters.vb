@@ -4,7 +4,7 @@ Imports VB = Microsoft.VisualBasic
 Partial Public Class Fm1
     Inherits System.Windows.Forms.Form
 
-#Region " ÁªºÏÑϼì Ëã·¨"
+#Region " AC值、组合、综合过滤 "
     ''' <summary>
     ''' Scores column 6 by the spread of the five numbers in cells 1 to 5. The rule is kept when the
     ''' count is from ia to ib inclusive.
