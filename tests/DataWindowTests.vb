@@ -193,7 +193,7 @@ Public Class DataWindowTests
     End Sub
 
     ' Each mark rule against the draw 03 07 12 18 22 (sum 62, first and fifth 25, fourth less
-    ' second 11), then the cases without a draw or without an answer.
+    ' second 11), then the cases without a draw or without a prediction.
     <Theory>
     <InlineData("s_yn_khewei", 8, 9, "2", "03 07 12 18 22", "×", Nothing)>
     <InlineData("s_yn_khewei", 8, 9, "3", "03 07 12 18 22", "√", Nothing)>
@@ -210,10 +210,10 @@ Public Class DataWindowTests
     <InlineData("s_yn_kzuhe3", 24, 25, "12 22", "03 07 12 18 22", "×", Nothing)>
     <InlineData("s_yn_kzuhe3", 24, 25, "12 22", "", "?", Nothing)>
     <InlineData("s_yn_knum", 14, 16, "", "03 07 12 18 22", "", Nothing)>
-    Public Sub EachMarkRuleComparesTheAnswerWithTheDraw(ByVal routine As String, ByVal column As Integer, ByVal mark As Integer, ByVal answer As String, ByVal award As String, ByVal expected As String, ByVal count As String)
+    Public Sub EachMarkRuleComparesThePredictionWithTheDraw(ByVal routine As String, ByVal column As Integer, ByVal mark As Integer, ByVal prediction As String, ByVal award As String, ByVal expected As String, ByVal count As String)
         Using d As New data()
             Dim r As DataRow = d.K225DataSet.tb.Rows.Add("2009100", award)
-            r(column) = answer
+            r(column) = prediction
             r(mark) = "old"
             CallByName(d, routine, CallType.Method)
             Assert.Equal(expected, r(mark))
