@@ -3,7 +3,7 @@ Partial Public Class Fm1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Checks the six start/end pairs in a fixed order and stops at the first fault, moving focus
+    ''' Checks the seven start/end pairs in a fixed order and stops at the first fault, moving focus
     ''' to the box that needs fixing. Each pair must be either both empty or both set, and the end
     ''' must not be below the start. When both boxes are empty, Val gives 0 for each, so the range
     ''' test passes and the pair counts as unset. S_dadi_touzu is called only after every pair
